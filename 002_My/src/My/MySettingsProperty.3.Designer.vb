@@ -1,0 +1,15 @@
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As MySettings
+            Get
+                Dim defaultSettings As MySettings = MySettings.Default
+                Return defaultSettings
+            End Get
+        End Property
+    End Module
+End Namespace
