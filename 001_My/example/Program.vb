@@ -8,5 +8,6 @@ Module Program
         End If
         Console.WriteLine("My.Resources._000: " & My.Resources._000.Size.ToString())
         Console.WriteLine("My.Application.Info.AssemblyName: " & My.Application.Info.AssemblyName)
+        Console.WriteLine("nortaza DefaultBaseURI: " & nortaza.nl.webapi.devkit.MySettings.Default.DefaultBaseURI)
     End Sub
 End Module
