@@ -19,7 +19,7 @@ Partial Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace Account.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -20,7 +20,7 @@ Namespace BlogReader
     End Class
 End Namespace
 
-Namespace My
+Namespace BlogReader.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

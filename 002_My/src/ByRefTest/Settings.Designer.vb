@@ -20,7 +20,7 @@ Namespace ByRefTest
     End Class
 End Namespace
 
-Namespace My
+Namespace ByRefTest.My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _

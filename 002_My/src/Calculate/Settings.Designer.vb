@@ -18,7 +18,7 @@ Namespace Calculate
     End Class
 End Namespace
 
-Namespace My
+Namespace Calculate.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

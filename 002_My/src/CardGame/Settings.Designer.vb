@@ -20,7 +20,7 @@ Namespace CardGame
     End Class
 End Namespace
 
-Namespace My
+Namespace CardGame.My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _

@@ -20,7 +20,7 @@ Namespace ConstAndReadOnly
     End Class
 End Namespace
 
-Namespace My
+Namespace ConstAndReadOnly.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

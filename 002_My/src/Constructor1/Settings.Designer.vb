@@ -17,7 +17,7 @@ Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace Constructor1.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

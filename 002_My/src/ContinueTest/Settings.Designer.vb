@@ -20,7 +20,7 @@ Namespace ContinueTest
     End Class
 End Namespace
 
-Namespace My
+Namespace ContinueTest.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -14,7 +14,7 @@ Namespace DataSetSample
     End Class
 End Namespace
 
-Namespace My
+Namespace DataSetSample.My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

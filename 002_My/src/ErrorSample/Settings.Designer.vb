@@ -13,7 +13,7 @@ Partial Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace ErrorSample.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

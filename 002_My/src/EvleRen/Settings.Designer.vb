@@ -20,7 +20,7 @@ Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace EvleRen.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -20,7 +20,7 @@ Namespace GridTest
     End Class
 End Namespace
 
-Namespace My
+Namespace GridTest.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -19,7 +19,7 @@ Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace H_Name.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

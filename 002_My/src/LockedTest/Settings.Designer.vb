@@ -14,7 +14,7 @@ Namespace LockedTest
     End Class
 End Namespace
 
-Namespace My
+Namespace LockedTest.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

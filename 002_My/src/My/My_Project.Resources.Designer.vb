@@ -10,7 +10,7 @@ Namespace My.Resources
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"), _
      Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
      Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
-    Friend Module Resources
+    Partial Friend Module Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
@@ -89,13 +89,6 @@ Namespace My.Resources
         Friend ReadOnly Property favicon() As System.Drawing.Icon
             Get
                 Dim obj As Object = ResourceManager.GetObject("favicon", resourceCulture)
-                Return CType(obj, System.Drawing.Icon)
-            End Get
-        End Property
-
-        Friend ReadOnly Property help() As System.Drawing.Icon
-            Get
-                Dim obj As Object = ResourceManager.GetObject("help", resourceCulture)
                 Return CType(obj, System.Drawing.Icon)
             End Get
         End Property

@@ -27,7 +27,7 @@ Namespace MyBlogs
     End Class
 End Namespace
 
-Namespace My
+Namespace MyBlogs.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -97,7 +97,7 @@ Namespace MyReader
     End Class
 End Namespace
 
-Namespace My
+Namespace MyReader.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -44,7 +44,7 @@ Namespace NativeWebServices
     End Class
 End Namespace
 
-Namespace My
+Namespace NativeWebServices.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -63,7 +63,7 @@ Namespace PCmeasure
     End Class
 End Namespace
 
-Namespace My
+Namespace PCmeasure.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

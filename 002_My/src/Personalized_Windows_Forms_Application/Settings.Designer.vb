@@ -54,7 +54,7 @@ Namespace Personalized_Windows_Forms_Application
     End Class
 End Namespace
 
-Namespace My
+Namespace Personalized_Windows_Forms_Application.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

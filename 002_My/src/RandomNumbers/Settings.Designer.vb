@@ -19,7 +19,7 @@ Friend NotInheritable Class Settings
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
-        If My.Application.SaveMySettingsOnExit Then
+        If Global.My.Application.SaveMySettingsOnExit Then
             My.Settings.Save()
         End If
     End Sub
@@ -33,7 +33,7 @@ Friend NotInheritable Class Settings
                If Not addedHandler Then
                     SyncLock addedHandlerLockObject
                         If Not addedHandler Then
-                            AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                            AddHandler Global.My.Application.Shutdown, AddressOf AutoSaveSettings
                             addedHandler = True
                         End If
                     End SyncLock
@@ -45,7 +45,7 @@ Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace RandomNumbers.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -18,7 +18,7 @@ Namespace Sample
     End Class
 End Namespace
 
-Namespace My
+Namespace Sample.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

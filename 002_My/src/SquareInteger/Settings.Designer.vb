@@ -17,7 +17,7 @@ Namespace SquareInteger
     End Class
 End Namespace
 
-Namespace My
+Namespace SquareInteger.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -20,7 +20,7 @@ Namespace StringBuilderConstructor
     End Class
 End Namespace
 
-Namespace My
+Namespace StringBuilderConstructor.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

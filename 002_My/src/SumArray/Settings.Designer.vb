@@ -20,7 +20,7 @@ Namespace SumArray
     End Class
 End Namespace
 
-Namespace My
+Namespace SumArray.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

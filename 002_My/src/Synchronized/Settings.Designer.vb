@@ -14,7 +14,7 @@ Namespace Synchronized
     End Class
 End Namespace
 
-Namespace My
+Namespace Synchronized.My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _

@@ -27,7 +27,7 @@ Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace TALTANOR_Win.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -20,7 +20,7 @@ Namespace ThemedContainerIconRedrawIssueExample
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
-        If My.Application.SaveMySettingsOnExit Then
+        If Global.My.Application.SaveMySettingsOnExit Then
             My.Settings.Save()
         End If
     End Sub
@@ -34,7 +34,7 @@ Namespace ThemedContainerIconRedrawIssueExample
                If Not addedHandler Then
                     SyncLock addedHandlerLockObject
                         If Not addedHandler Then
-                            AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                            AddHandler Global.My.Application.Shutdown, AddressOf AutoSaveSettings
                             addedHandler = True
                         End If
                     End SyncLock
@@ -46,7 +46,7 @@ Namespace ThemedContainerIconRedrawIssueExample
     End Class
 End Namespace
 
-Namespace My
+Namespace ThemedContainerIconRedrawIssueExample.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -18,7 +18,7 @@ Namespace TimeTest
     End Class
 End Namespace
 
-Namespace My
+Namespace TimeTest.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

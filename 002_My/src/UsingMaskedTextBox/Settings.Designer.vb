@@ -18,7 +18,7 @@ Namespace UsingMaskedTextBox
     End Class
 End Namespace
 
-Namespace My
+Namespace UsingMaskedTextBox.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

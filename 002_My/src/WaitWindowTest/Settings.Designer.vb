@@ -18,7 +18,7 @@ Namespace WaitWindowTest
     End Class
 End Namespace
 
-Namespace My
+Namespace WaitWindowTest.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

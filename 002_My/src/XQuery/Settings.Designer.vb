@@ -47,7 +47,7 @@ Partial Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace XQuery.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -18,7 +18,7 @@ Partial Friend NotInheritable Class Settings
 End Class
 End Namespace
 
-Namespace My
+Namespace hayami7.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

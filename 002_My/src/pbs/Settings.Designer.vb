@@ -44,7 +44,7 @@ Namespace pbs
     End Class
 End Namespace
 
-Namespace My
+Namespace pbs.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -18,7 +18,7 @@ Partial Friend NotInheritable Class MySettings
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
-        If My.Application.SaveMySettingsOnExit Then
+        If Global.My.Application.SaveMySettingsOnExit Then
             My.Settings.Save()
         End If
     End Sub
@@ -32,7 +32,7 @@ Partial Friend NotInheritable Class MySettings
                If Not addedHandler Then
                     SyncLock addedHandlerLockObject
                         If Not addedHandler Then
-                            AddHandler My.Application.Shutdown, AddressOf AutoSaveSettings
+                            AddHandler Global.My.Application.Shutdown, AddressOf AutoSaveSettings
                             addedHandler = True
                         End If
                     End SyncLock
@@ -64,7 +64,7 @@ Partial Friend NotInheritable Class MySettings
 End Class
 End Namespace
 
-Namespace My
+Namespace M.Elbedex_Brasaro.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

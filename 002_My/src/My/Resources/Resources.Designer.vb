@@ -9,8 +9,6 @@ Namespace My.Resources
     '''</summary>
     Partial Friend Module Resources
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>

@@ -20,7 +20,7 @@ Namespace ASP.NET.KIT
     End Class
 End Namespace
 
-Namespace My
+Namespace ASP.NET.KIT.My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
