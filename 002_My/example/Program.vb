@@ -9,5 +9,6 @@ Module Program
         Console.WriteLine("My.Resources.bell_link: " & My.Resources.bell_link.Size.ToString())
         Console.WriteLine("My.Application.Info.AssemblyName: " & My.Application.Info.AssemblyName)
         Console.WriteLine("Personalized_Windows_Forms_Application.My.Settings.ForeColor: " & Personalized_Windows_Forms_Application.My.Settings.ForeColor.Name)
+        Console.WriteLine("CYRINEX Home: " & CYRINEX.My.MySettings.Default.Home)
     End Sub
 End Module
