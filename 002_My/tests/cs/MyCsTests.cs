@@ -65,7 +65,7 @@ public class MyCsTests
     {
         object Member(string name) => myProject.GetProperty(name, BindingFlags.Static | BindingFlags.NonPublic).GetValue(null);
         Assert.Equal(Environment.MachineName, ((Computer)Member("Computer")).Name);
-        Assert.Equal("MyCs.Tests", ((ApplicationBase)Member("Application")).Info.AssemblyName);
+        Assert.Equal("MyCs002.Tests", ((ApplicationBase)Member("Application")).Info.AssemblyName);
         Assert.NotNull(((User)Member("User")).Name);
         Assert.NotNull(Member("WebServices"));
         foreach (var name in new[] { "Computer", "Application", "User", "WebServices" })
@@ -84,7 +84,7 @@ public class MyCsTests
     public void StandaloneMyApplicationAndMyComputerAnswer(Type application, Type computer)
     {
         if (application != null)
-            Assert.Equal("MyCs.Tests", ((ApplicationBase)Activator.CreateInstance(application, true)).Info.AssemblyName);
+            Assert.Equal("MyCs002.Tests", ((ApplicationBase)Activator.CreateInstance(application, true)).Info.AssemblyName);
         Assert.Equal(Environment.MachineName, ((Computer)Activator.CreateInstance(computer, true)).Name);
     }
 }

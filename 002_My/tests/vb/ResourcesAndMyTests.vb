@@ -21,6 +21,6 @@ Public Class ResourcesAndMyTests
     <Fact>
     Public Sub MyApplicationAnswers()
         Assert.IsAssignableFrom(Of WindowsFormsApplicationBase)(My.Application)
-        Assert.Equal("App.Tests", My.Application.Info.AssemblyName)
+        Assert.Equal("App002.Tests", My.Application.Info.AssemblyName)
     End Sub
 End Class
